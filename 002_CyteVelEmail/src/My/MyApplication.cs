@@ -1,0 +1,11 @@
+namespace CyteVelEmail.My
+{
+    [System.CodeDom.Compiler.GeneratedCodeAttribute("MyTemplate", "8.0.0.0"), System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)]
+    internal class MyApplication : Microsoft.VisualBasic.ApplicationServices.ApplicationBase
+    {
+        [System.Diagnostics.DebuggerNonUserCode()]
+        public MyApplication()
+        {
+        }
+    }
+}

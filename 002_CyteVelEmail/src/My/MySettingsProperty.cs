@@ -1,0 +1,12 @@
+namespace CyteVelEmail.My
+{
+    [Microsoft.VisualBasic.CompilerServices.StandardModuleAttribute(), System.Diagnostics.DebuggerNonUserCodeAttribute(), Microsoft.VisualBasic.HideModuleNameAttribute()]
+    internal sealed class MySettingsProperty
+    {
+        [System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")]
+        internal static CyteVelEmail.My.MySettings Settings
+        {
+            get { return CyteVelEmail.My.MySettings.Default; }
+        }
+    }
+}
