@@ -4,9 +4,9 @@ namespace CyteVelEmail.My
     internal sealed class MySettingsProperty
     {
         [System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")]
-        internal static CyteVelEmail.My.MySettings Settings
+        internal static global::CyteVelEmail.My.MySettings Settings
         {
-            get { return CyteVelEmail.My.MySettings.Default; }
+            get { return global::CyteVelEmail.My.MySettings.Default; }
         }
     }
 }
