@@ -258,14 +258,11 @@ Public Class Auction
     Public Function TotalListingFee() As Double
         Dim l_InsertionFee, l_BuyNowFee, l_ReserveFee, l_PictureFee, l_OtherFees As Double
         Try
-            ' This overwrites the stored list price with price times item count. Each call
-            ' multiplies again, and ListPrice reads back the product. With NumberOfItems left at 0
-            ' the price becomes 0, so no insertion fee is charged.
-            m_ListPrice = m_ListPrice * m_NumberofItems
-
+            ' The band is taken from price times item count; the stored price is left as it is.
+            ' With NumberOfItems left at 0 the product is 0, so no insertion fee is charged.
             ' Bands are inclusive at both ends. For example, 3 items at 5.00 make 15.00, which
             ' falls in the 10 to 24.99 band for a fee of 0.60.
-            Select Case m_ListPrice
+            Select Case m_ListPrice * m_NumberofItems
                 Case 0 : l_InsertionFee = 0
                 Case 0.01 To 0.99 : l_InsertionFee = 0.2
                 Case 1 To 9.99 : l_InsertionFee = 0.35
@@ -487,10 +484,6 @@ Public Class Auction
         End Select
     End Function
 
-    ''' <summary>
-    ''' This calls TotalListingFee, so each call multiplies the stored list price by the item count
-    ''' again.
-    ''' </summary>
     Public Function TotalFees() As Double
         Return (TotalListingFee() + TotalPayPalFee() + TotalFinalValueFee())
     End Function

@@ -189,14 +189,14 @@ Public Class Store
                 If m_PicturePack12 = True Then
                     l_MerchFee = l_MerchFee
                 Else
-                    ' This is scaled by the multiplier here and again at the end. Over 60 days it
-                    ' comes to 0.75 × 2 × 2 = 3.00.
-                    l_MerchFee += (0.75 * l_ListMultiplier)
+                    ' Scaled with the other merchandising charges at the end. Over 60 days it
+                    ' comes to 0.75 × 2 = 1.50.
+                    l_MerchFee += 0.75
                 End If
             End If
 
-            ' This charge is also scaled twice. Over 90 days it comes to 0.76 × 3 × 3 = 6.84.
-            If m_PicturePack12 = True Then l_MerchFee += (0.76 * l_ListMultiplier)
+            ' Also scaled at the end. Over 90 days it comes to 0.76 × 3 = 2.28.
+            If m_PicturePack12 = True Then l_MerchFee += 0.76
 
             ' The picture fee is added after scaling, so it is the same for every list period. For
             ' example, 4 pictures give 0.45.
@@ -277,7 +277,7 @@ Public Class Store
     '*************************Total********************************
     '************************************************************************
     Public Function TotalFees() As Double
-        ' The three parts are worked out independently. Unlike the auction, calling this again
+        ' The three parts are worked out independently. Like the auction, calling this again
         ' returns the same total.
         Return (TotalListingFee() + TotalPayPalFee() + TotalFinalValueFee())
 

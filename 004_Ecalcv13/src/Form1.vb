@@ -357,7 +357,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub txtList_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtList_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtList.Leave
         txtSell.Text = txtList.Text
     End Sub
 
@@ -366,10 +366,10 @@ Public Class Form1
 
     End Sub
 
-    Private Sub txtPics_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtPics_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPics.Enter
         txtPics.Refresh()
     End Sub
-    Private Sub txtPics_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtPics_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPics.Leave
 
         Dim picturecost As Double
         Try
