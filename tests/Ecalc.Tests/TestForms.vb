@@ -23,8 +23,9 @@ Friend Module TestForms
     End Function
 
     ''' <summary>
-    ''' Runs step, closing each message box that it opens, and each open form of type
-    ''' closeForm once no message box is left. Returns the texts of the message boxes.
+    ''' Runs step, closing each message box that it opens, and each shown form of type
+    ''' closeForm once no message box is left. Returns the texts of the message boxes and the
+    ''' titles of the forms it closed, in turn.
     ''' </summary>
     Friend Function Answering(ByVal [step] As Action, Optional ByVal closeForm As Type = Nothing) As List(Of String)
         Dim texts As New List(Of String)
@@ -39,7 +40,10 @@ Friend Module TestForms
                     End If
                 Next
                 For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If open.GetType() Is closeForm AndAlso open.Visible Then open.Close()
+                    If open.GetType() Is closeForm AndAlso open.Visible Then
+                        texts.Add(open.Text)
+                        open.Close()
+                    End If
                 Next
             End Sub
         timer.Start()
