@@ -21,6 +21,7 @@ Partial Class Contact
         '
         'CyteVelEmail1
         '
+        Me.CyteVelEmail1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.CyteVelEmail1.Location = New System.Drawing.Point(0, 0)
         Me.CyteVelEmail1.Name = "CyteVelEmail1"
         Me.CyteVelEmail1.SendTo = "support@product-site.example"
