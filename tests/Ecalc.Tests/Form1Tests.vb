@@ -66,12 +66,13 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ResetClearsTheBoxesOfBothCalculators()
-        For Each box As TextBox In {form.txtList, form.txtSell, form.txtShip, form.txtReserve, form.txtBuyNow, form.txtList2, form.txtSell2, form.txtShip2, form.txtListfee, form.txtFinalfee, form.txtPaypalfee, form.txtTotalfee}
+        Dim boxes As TextBox() = {form.txtList, form.txtSell, form.txtShip, form.txtReserve, form.txtBuyNow, form.txtList2, form.txtSell2, form.txtShip2, form.txtListfee, form.txtFinalfee, form.txtPaypalfee, form.txtTotalfee}
+        For Each box As TextBox In boxes
             box.Text = "9"
         Next
         form.txtPics.Text = "4"
         form.btnReset.PerformClick()
-        For Each box As TextBox In {form.txtList, form.txtSell, form.txtShip, form.txtReserve, form.txtBuyNow, form.txtList2, form.txtSell2, form.txtShip2, form.txtListfee, form.txtFinalfee, form.txtPaypalfee, form.txtTotalfee}
+        For Each box As TextBox In boxes
             Assert.Equal("", box.Text)
         Next
         Assert.Equal("1", form.txtPics.Text)
