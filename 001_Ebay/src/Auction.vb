@@ -258,11 +258,12 @@ Public Class Auction
     Public Function TotalListingFee() As Double
         Dim l_InsertionFee, l_BuyNowFee, l_ReserveFee, l_PictureFee, l_OtherFees As Double
         Try
-            ' The band is taken from price times item count; the stored price is left as it is.
-            ' With NumberOfItems left at 0 the product is 0, so no insertion fee is charged.
-            ' Bands are inclusive at both ends. For example, 3 items at 5.00 make 15.00, which
-            ' falls in the 10 to 24.99 band for a fee of 0.60.
-            Select Case m_ListPrice * m_NumberofItems
+            ' The band is taken from price times item count, rounded to the cent so that a product
+            ' such as 3 × 8.33 (24.990000000000002 in floating point) still falls in a band; the
+            ' stored price is left as it is. With NumberOfItems left at 0 the product is 0, so no
+            ' insertion fee is charged. Bands are inclusive at both ends. For example, 3 items at
+            ' 5.00 make 15.00, which falls in the 10 to 24.99 band for a fee of 0.60.
+            Select Case Math.Round(m_ListPrice * m_NumberofItems, 2)
                 Case 0 : l_InsertionFee = 0
                 Case 0.01 To 0.99 : l_InsertionFee = 0.2
                 Case 1 To 9.99 : l_InsertionFee = 0.35
@@ -474,13 +475,13 @@ Public Class Auction
     ''' <summary>
     ''' The rate is 5.25% up to 25, 3% of the amount over 25 up to 1000, and 1.5% of the amount over
     ''' 1000. For example, a sale of 100 gives 75 × 0.03 + 1.31 = 3.56. A sale of 2000 gives 1000 ×
-    ''' 0.015 + 1.31 + 26.81 = 43.12.
+    ''' 0.015 + 1.31 + 29.25 = 45.56.
     ''' </summary>
     Public Function TotalFinalValueFee() As Double
         Select Case m_SellPrice
             Case 0 To 25 : TotalFinalValueFee = (m_SellPrice * 0.0525)
             Case 25.01 To 1000 : TotalFinalValueFee = (((m_SellPrice - 25) * 0.03) + 1.31)
-            Case Is > 1000 : TotalFinalValueFee = (((m_SellPrice - 1000) * 0.015) + 1.31 + 26.81)
+            Case Is > 1000 : TotalFinalValueFee = (((m_SellPrice - 1000) * 0.015) + 1.31 + 29.25)
         End Select
     End Function
 

@@ -250,13 +250,14 @@ Public Class Store
     Public Function TotalFinalValueFee() As Double
         ' With store credit, the result is the standard tiered fee minus the credit for the same
         ' sale. For example, a sale of 20 gives 2.00 − 1.20 = 0.80. A sale of 50 gives 4.25 −
-        ' 2.4375 = 1.8125.
+        ' 2.4375 = 1.8125. The credit is 6% up to 25 and 3.75% of the amount over 25 up to 1000,
+        ' which comes to 1.50 + 36.5625 = 38.0625 at 1000, and 2.25% of the amount over 1000.
         If m_UseStoreCredit Then
             Select Case m_SellPrice
                 Case 0 To 25 : TotalFinalValueFee = (m_SellPrice * 0.1) - (m_SellPrice * 0.06)
                 Case 25.01 To 100 : TotalFinalValueFee = ((m_SellPrice - 25) * 0.07 + 2.5) - ((m_SellPrice - 25) * 0.0375 + 1.5)
                 Case 100.01 To 1000 : TotalFinalValueFee = ((m_SellPrice - 100) * 0.05 + 7.75) - ((m_SellPrice - 25) * 0.0375 + 1.5)
-                Case Is > 1000 : TotalFinalValueFee = ((m_SellPrice - 1000) * 0.03 + 52.75) - ((m_SellPrice - 1000) * 0.0225 + 36.56)
+                Case Is > 1000 : TotalFinalValueFee = ((m_SellPrice - 1000) * 0.03 + 52.75) - ((m_SellPrice - 1000) * 0.0225 + 38.0625)
             End Select
 
         Else

@@ -35,6 +35,7 @@ Public Class AuctionTests
     <InlineData(499.99, 1, 3.6)>
     <InlineData(500, 1, 4.8)>
     <InlineData(5, 3, 0.6)>
+    <InlineData(8.33, 3, 0.6)>
     <InlineData(15, 2, 1.2)>
     <InlineData(15, 0, 0)>
     Public Sub InsertionFeeBandOfPriceTimesItems(ByVal price As Double, ByVal items As Double, ByVal fee As Double)
@@ -117,7 +118,7 @@ Public Class AuctionTests
     <InlineData(25, 1.3125)>
     <InlineData(100, 3.56)>
     <InlineData(1000, 30.56)>
-    <InlineData(2000, 43.12)>
+    <InlineData(2000, 45.56)>
     Public Sub FinalValueFeeTiers(ByVal sold As Double, ByVal fee As Double)
         Dim auction As Auction = Listing(0)
         auction.SellPrice = sold

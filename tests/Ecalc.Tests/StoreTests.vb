@@ -48,7 +48,7 @@ Public Class StoreTests
     <InlineData(20, True, 0.8)>
     <InlineData(50, True, 1.8125)>
     <InlineData(500, True, 8.4375)>
-    <InlineData(2000, True, 23.69)>
+    <InlineData(2000, True, 22.1875)>
     Public Sub FinalValueFeeTiersAndStoreCredit(ByVal sold As Double, ByVal credit As Boolean, ByVal fee As Double)
         Dim store As Store = Listing(10, 30)
         store.SellPrice = sold
