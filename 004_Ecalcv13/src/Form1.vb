@@ -157,14 +157,13 @@ Public Class Form1
         Try
             Dim auctionprice As Ebay.Auction = New Ebay.Auction
             auctionprice.ListPrice = txtList.Text
-            ' Double.Parse throws on an empty box, and Reset leaves reserve, buy-now and shipping
-            ' empty. A blank field therefore ends in the message box below, and the fee boxes are
-            ' not updated.
+            ' Double.Parse throws on an empty box. Reset leaves reserve, buy-now and shipping
+            ' empty, so those optional boxes count as 0 when blank.
             auctionprice.NumberOfItems = Double.Parse(txtItems.Text)
             auctionprice.SellPrice = Double.Parse(txtSell.Text)
-            auctionprice.ReservePrice = Double.Parse(txtReserve.Text)
-            auctionprice.BuyNowPrice = Double.Parse(txtBuyNow.Text)
-            auctionprice.ShippingCharge = Double.Parse(txtShip.Text)
+            auctionprice.ReservePrice = If(txtReserve.Text = "", 0, Double.Parse(txtReserve.Text))
+            auctionprice.BuyNowPrice = If(txtBuyNow.Text = "", 0, Double.Parse(txtBuyNow.Text))
+            auctionprice.ShippingCharge = If(txtShip.Text = "", 0, Double.Parse(txtShip.Text))
             auctionprice.NumberofPictures = Double.Parse(txtPics.Text)
 
 
@@ -400,7 +399,7 @@ Public Class Form1
             Dim storeprice As Ebay.Store = New Ebay.Store
             storeprice.ListPrice = Double.Parse(txtList2.Text)
             storeprice.SellPrice = Double.Parse(txtSell2.Text)
-            storeprice.ShippingCharge = Double.Parse(txtShip2.Text)
+            storeprice.ShippingCharge = If(txtShip2.Text = "", 0, Double.Parse(txtShip2.Text))
             storeprice.NumberofPictures = Double.Parse(txtPics2.Text)
 
             ' ComboBox1 accepts typed text. Text that matches none of these cases leaves

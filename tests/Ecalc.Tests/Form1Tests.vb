@@ -18,8 +18,7 @@ Public Class Form1Tests
         form.txtList.Text = "15.00"
         form.txtItems.Text = "2"
         form.txtSell.Text = "40"
-        form.txtReserve.Text = "0"
-        form.txtBuyNow.Text = "0"
+        ' Reserve and buy-now are left blank, as Reset leaves them.
         form.txtShip.Text = "10"
         form.txtPics.Text = "3"
         form.chkPaypal.Checked = True
@@ -36,7 +35,6 @@ Public Class Form1Tests
         form.StoreToolStripMenuItem.PerformClick()
         form.txtList2.Text = "30"
         form.txtSell2.Text = "50"
-        form.txtShip2.Text = "0"
         form.ComboBox1.Text = "90 Days"
         form.chkSupersize2.Checked = True
         form.chkPaypal2.Checked = True
