@@ -144,9 +144,9 @@ namespace CyteVelEmail
         {
             try
             {
-                System.Net.Mail.MailMessage newMsg = new System.Net.Mail.MailMessage(txtFrom.Text, m_SendTo, m_Subject, txtMessage.Text);
-                System.Net.Mail.SmtpClient c = new System.Net.Mail.SmtpClient(m_SmtpClient);
-                c.Send(newMsg);
+                using (System.Net.Mail.MailMessage newMsg = new System.Net.Mail.MailMessage(txtFrom.Text, m_SendTo, m_Subject, txtMessage.Text))
+                using (System.Net.Mail.SmtpClient c = new System.Net.Mail.SmtpClient(m_SmtpClient))
+                    c.Send(newMsg);
                 System.Windows.Forms.MessageBox.Show("Email Sent Successfully", "Thank You", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Asterisk);
                 txtMessage.Clear();
                 txtFrom.Clear();
