@@ -256,7 +256,10 @@ Public Class Key
         Dim pnt2 As New Drawing.Point(Me.Width, Me.Height)
         Dim VistaFill As New Drawing2D.LinearGradientBrush(pnt1, pnt2, Color.DarkSlateBlue, Color.DarkBlue)
         ' Drawing through CreateGraphics is not kept, so the next Paint of the form erases it.
-        CreateGraphics.FillRectangle(VistaFill, New Rectangle(0, 0, Width, Height))
+        Using gr As Graphics = CreateGraphics()
+            gr.FillRectangle(VistaFill, New Rectangle(0, 0, Width, Height))
+        End Using
+        VistaFill.Dispose()
 
     End Sub
 
@@ -326,11 +329,11 @@ Public Class Key
 
         ' Clear the background.
         gr.FillRectangle( _
-            New SolidBrush(Drawing.Color.CornflowerBlue), _
+            Brushes.CornflowerBlue, _
             Me.ClientRectangle)
 
         ' Select a brush.
-        Dim br As New SolidBrush(Drawing.Color.FromArgb(0, 0, 0, 0))
+        Dim br As New SolidBrush(Drawing.Color.FromArgb(100, 0, 0, 0))
         ' The shadow pass is drawn at (10, 30) and the main text at (7, 27), which is 3 pixels up
         ' and left. Both use the same font.
         Dim ThisFont As New Font("Agency FB", 20, FontStyle.Bold)
@@ -340,8 +343,13 @@ Public Class Key
 
         ' Draw the string.
         br.Color = Drawing.Color.FromArgb(210, 0, 0, 0)
-        ' Alpha 210 of 255 makes the text about 82% opaque.
+        ' Alpha 210 of 255 makes the text about 82% opaque, over a shadow of alpha 100.
         gr.DrawString("CyteVel.net - Ebay & PayPal Calculator v2.0", ThisFont, br, 7, 27)
+
+        ' The bitmap keeps what was drawn, so the drawing objects can go.
+        br.Dispose()
+        ThisFont.Dispose()
+        gr.Dispose()
 
         ' Force a repaint.
         Me.Invalidate()
