@@ -110,7 +110,6 @@ Public Class Form1
     End Sub
     Private Sub EmailSupportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmailSupportToolStripMenuItem.Click
         Try
-            Dim mail As New Contact
             ' My.Forms gives the default instance, so repeated clicks show the same Contact form.
             My.Forms.Contact.Show()
         Catch ex As Exception
@@ -372,7 +371,7 @@ Public Class Form1
 
         Dim picturecost As Double
         Try
-            If CDbl(txtPics.Text) >= CDbl("5") Then
+            If CDbl(txtPics.Text) >= 5 Then
                 picturecost = Double.Parse(txtPics.Text)
                 picturecost = (picturecost - 1) * (0.15)
 
