@@ -190,7 +190,7 @@ namespace CyteVelEmail
 
         private void txtFrom_Validating(object sender, System.ComponentModel.CancelEventArgs e)
         {
-            if (txtFrom.Text.Contains("@") & txtFrom.Text.Contains(".") | txtFrom.Text.Length == 0)
+            if ((txtFrom.Text.Contains("@") && txtFrom.Text.Contains(".")) || txtFrom.Text.Length == 0)
             {
                 return;
             }
